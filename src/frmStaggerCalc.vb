@@ -23,7 +23,7 @@ Public Class frmStaggerCalc
                         sCurrentRow = MyReader.ReadFields()
                         ' The compare is case-sensitive, so names that differ only in case are
                         ' kept as separate tracks.
-                        If String.Compare(sCurrentRow(0), cbFileNames.Text) <> 0 Then
+                        If String.Compare(sCurrentRow(0), Replace(cbFileNames.Text, ",", "")) <> 0 Then
                             FileName = FileName & sCurrentRow(0) & ", " & sCurrentRow(1) & ", " & sCurrentRow(2) & ", " _
                                 & sCurrentRow(3) & ", " & sCurrentRow(4) & ", " & sCurrentRow(5) & vbCr & vbLf
                         End If
