@@ -47,6 +47,8 @@ Public Class frmStaggerCalc
         ' Commas are the field delimiter; one left in would shift every later field when read
         ' back.
         tbComments.Text = Replace(tbComments.Text, ",", "")
+        ' A line break would end the row early, so the comment's lines are joined with spaces.
+        tbComments.Text = Join(tbComments.Lines, " ")
 
         sLine = cbFileNames.Text & ", " & tbComments.Text & ", " & tbRadius.Text & ", " & tbTireCirc.Text _
             & ", " & tbTrackWidth.Text & ", " & tbBanking.Text & vbCr & vbLf

@@ -115,10 +115,10 @@ Public Class frmStaggerCalcTests
     End Sub
 
     <Fact>
-    Public Sub SaveDropsCommasFromNameAndComments()
+    Public Sub SaveDropsCommasAndCommentLineBreaks()
         Start()
         Field("cbFileNames").Text = "Oval, East"
-        Field("tbComments").Text = "wet, then dry"
+        Field("tbComments").Text = "wet, then" & vbCrLf & "dry"
 
         Click("btnSave")
 
