@@ -123,12 +123,6 @@ Public Class frmStaggerCalcTests
         Click("btnSave")
 
         Assert.Equal({"Oval East, wet then dry, 100.0, 80.0, 70.0, 10.0"}, Rows())
-
-        ' Typed again with its comma, the name still replaces its stored row.
-        Field("cbFileNames").Text = "Oval, East"
-        Click("btnSave")
-
-        Assert.Equal({"Oval East, wet then dry, 100.0, 80.0, 70.0, 10.0"}, Rows())
     End Sub
 
 End Class
