@@ -4,7 +4,6 @@ Public Class frmStaggerCalc
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
         Dim sLine As String
-        Dim fileStr As String
 
 
         If My.Computer.FileSystem.FileExists("StaggerData.csv") Then
