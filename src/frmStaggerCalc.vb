@@ -9,7 +9,7 @@ Public Class frmStaggerCalc
         If My.Computer.FileSystem.FileExists("StaggerData.csv") Then
 
             ' If file exists, remove any records of the same track name
-            Dim FileName As String = Nothing
+            Dim OtherTracks As String = Nothing
 
             Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser("StaggerData.csv")
 
@@ -23,7 +23,7 @@ Public Class frmStaggerCalc
                         ' The compare is case-sensitive, so names that differ only in case are
                         ' kept as separate tracks.
                         If String.Compare(sCurrentRow(0), Replace(cbFileNames.Text, ",", "")) <> 0 Then
-                            FileName = FileName & sCurrentRow(0) & ", " & sCurrentRow(1) & ", " & sCurrentRow(2) & ", " _
+                            OtherTracks = OtherTracks & sCurrentRow(0) & ", " & sCurrentRow(1) & ", " & sCurrentRow(2) & ", " _
                                 & sCurrentRow(3) & ", " & sCurrentRow(4) & ", " & sCurrentRow(5) & vbCr & vbLf
                         End If
 
@@ -36,7 +36,7 @@ Public Class frmStaggerCalc
 
             ' Rewrites the file with every other track, so the append below leaves one row per
             ' name, with the saved track last.
-            My.Computer.FileSystem.WriteAllText("StaggerData.csv", FileName, False)
+            My.Computer.FileSystem.WriteAllText("StaggerData.csv", OtherTracks, False)
 
         End If
 
