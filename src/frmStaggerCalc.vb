@@ -118,7 +118,7 @@ Public Class frmStaggerCalc
     ''' </summary>
     Private Sub calculateStagger()
 
-        Dim TurningRadius, TrackWidth, TireCircInside, TrackBanking, RearWidth, RadiusRear, TireCircRear As Double
+        Dim TurningRadius, TrackWidth, TireCircInside, TrackBanking, RearWidth, RadiusRear, Stagger As Double
 
         TurningRadius = Val(tbRadius.Text)
         TireCircInside = Val(tbTireCirc.Text)
@@ -132,12 +132,12 @@ Public Class frmStaggerCalc
         ' Radius is in feet and width in inches, so the width is divided by 12 first.
         RadiusRear = TurningRadius + (RearWidth / 12)
 
-        ' calculate rear tire circumference 
-        TireCircRear = ((TireCircInside * RadiusRear) / TurningRadius) - TireCircInside
+        ' calculate stagger
+        Stagger = ((TireCircInside * RadiusRear) / TurningRadius) - TireCircInside
 
         ' Return calculated values
-        tbStagger.Text = Format(TireCircRear, "#.0#")
-        tbTireCircOutside.Text = Format(TireCircInside + TireCircRear, "#.0#")
+        tbStagger.Text = Format(Stagger, "#.0#")
+        tbTireCircOutside.Text = Format(TireCircInside + Stagger, "#.0#")
 
     End Sub
 
